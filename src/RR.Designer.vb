@@ -220,7 +220,7 @@ Partial Class RR
         '
         Me.B3.Font = New System.Drawing.Font("Rockwell", 16.0!, System.Drawing.FontStyle.Bold)
         Me.B3.ForeColor = System.Drawing.Color.Black
-        Me.B3.Location = New System.Drawing.Point(414, 60)
+        Me.B3.Location = New System.Drawing.Point(488, 60)
         Me.B3.Name = "B3"
         Me.B3.Size = New System.Drawing.Size(30, 30)
         Me.B3.TabIndex = 3
@@ -274,7 +274,7 @@ Partial Class RR
         '
         Me.B2.Font = New System.Drawing.Font("Rockwell", 16.0!, System.Drawing.FontStyle.Bold)
         Me.B2.ForeColor = System.Drawing.Color.Black
-        Me.B2.Location = New System.Drawing.Point(488, 60)
+        Me.B2.Location = New System.Drawing.Point(414, 60)
         Me.B2.Name = "B2"
         Me.B2.Size = New System.Drawing.Size(30, 30)
         Me.B2.TabIndex = 2
