@@ -19,7 +19,7 @@ Public Class RC
     Private Sub B_Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Cancel.Click
         ' Cancel leaves BANDR and C_Selected unchanged.
         RR.C_Click = False
-        Me.Hide()
+        Me.DialogResult = DialogResult.Cancel
     End Sub
 
     Private Sub C00_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C00.Click
@@ -83,12 +83,12 @@ Public Class RC
         RR.C_Selected = RCS
         RR.C_Click = True
         RR.BANDR(RR.CBAND) = RCS
-        Me.Hide()
+        Me.DialogResult = DialogResult.OK
     End Sub
 
     ''' <summary>
-    ''' Load is raised only before the form is first shown; Hide keeps the instance, so showing it
-    ''' again does not run this again.
+    ''' Setting DialogResult ends the dialog, so each ShowDialog raises Load again and the swatches
+    ''' follow the band that opened the window.
     ''' </summary>
     Private Sub RC_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' A 99 in the current band's format row marks that colour as not allowed for the band;
