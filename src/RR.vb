@@ -305,8 +305,9 @@ Public Class RR
                 RR = Int(TB_RO / (10 ^ FMT))
             Else
                 ' For gold and silver, 9 - FMT gives -1 and -2, so the value is scaled up instead:
-                ' 4.7 with FMT 10 gives 47.
-                RR = Int(TB_RO / (10 ^ (9 - FMT)))
+                ' 4.7 with FMT 10 gives 47. CDec drops the binary rounding of dividing by 0.1 or 0.01,
+                ' so 1.2 gives 12 and not 11.
+                RR = Int(CDec(TB_RO / (10 ^ (9 - FMT))))
             End If
             '
             BANDR(0) = Val(Mid(CStr(RR), 1, 1))
