@@ -18,8 +18,9 @@ Module UI
     End Function
 
     Sub Click(ByVal f As Form, ByVal name As String)
-        Assert.True(Find(f, name).Enabled, name & " cannot be clicked")
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Find(f, name), New Object() {EventArgs.Empty})
+        Dim c = Find(f, name)
+        Assert.True(c.Enabled, name & " cannot be clicked")
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
     End Sub
 
     ''' <summary>Clicks V, types the text, clicks V again.</summary>
