@@ -5,20 +5,19 @@ Public Class RRTests
     Public Sub StartsWithFourBandsOfTenOhms()
         Dim f = Start()
         Assert.Equal({Color.Brown, Color.Black, Color.Black, Color.Gold}, Bands(f, 4))
-        Assert.Equal({"10", "5", "N/A"}, {Find(f, "TB_R").Text, Find(f, "TB_E").Text, Find(f, "TB_T").Text})
+        Assert.Equal({"10", "5", "N/A"}, Values(f))
         f.Close()
     End Sub
 
     <Fact>
     Public Sub EachBandCountHasItsLayoutAndDefaults()
         Dim f = Start()
-        Dim NUD1 = CType(Find(f, "NUD1"), NumericUpDown)
         For Each c In {New With {.N = 3, .R = "10", .E = "N/A", .T = "N/A"},
                        New With {.N = 5, .R = "100", .E = "5", .T = "N/A"},
                        New With {.N = 6, .R = "100", .E = "5", .T = "15"}}
-            NUD1.Value = c.N
+            SetBandCount(f, c.N)
             Assert.Equal(Enumerable.Range(0, 6).Select(Function(i) i < c.N), Enumerable.Range(0, 6).Select(Function(i) Find(f, "B" & i).Visible))
-            Assert.Equal({c.R, c.E, c.T}, {Find(f, "TB_R").Text, Find(f, "TB_E").Text, Find(f, "TB_T").Text})
+            Assert.Equal({c.R, c.E, c.T}, Values(f))
         Next
         ' The bands read left to right in their own order.
         Dim lefts = Enumerable.Range(0, 6).Select(Function(i) Find(f, "B" & i).Left).ToArray()
@@ -45,7 +44,7 @@ Public Class RRTests
         Assert.Equal("99000000", Find(f, "TB_R").Text)
         Type(f, "B_R", "TB_R", "0.01")
         Assert.Equal({Color.Brown, Color.Black, Color.Silver}, Bands(f, 3))
-        CType(Find(f, "NUD1"), NumericUpDown).Value = 5
+        SetBandCount(f, 5)
         Type(f, "B_R", "TB_R", "1E9")
         Assert.Equal("9990000", Find(f, "TB_R").Text)
         Type(f, "B_R", "TB_R", "0.5")
@@ -61,7 +60,7 @@ Public Class RRTests
         Assert.Equal({Color.Yellow, Color.Magenta, Color.Gold}, Bands(f, 3))
         Type(f, "B_R", "TB_R", "0.47")
         Assert.Equal({Color.Yellow, Color.Magenta, Color.Silver}, Bands(f, 3))
-        CType(Find(f, "NUD1"), NumericUpDown).Value = 5
+        SetBandCount(f, 5)
         Type(f, "B_R", "TB_R", "4.75")
         Assert.Equal({Color.Yellow, Color.Magenta, Color.Green, Color.Silver}, Bands(f, 4))
         f.Close()
@@ -74,7 +73,7 @@ Public Class RRTests
         Assert.Equal({"5", Color.Gold.Name}, {Find(f, "TB_E").Text, Find(f, "B3").BackColor.Name})
         Type(f, "B_E", "TB_E", "15")
         Assert.Equal("20", Find(f, "TB_E").Text)
-        CType(Find(f, "NUD1"), NumericUpDown).Value = 6
+        SetBandCount(f, 6)
         Type(f, "B_E", "TB_E", "2")
         Type(f, "B_T", "TB_T", "20")
         Assert.Equal({Color.Red, Color.Yellow}, {Find(f, "B4").BackColor, Find(f, "B5").BackColor})
@@ -85,7 +84,7 @@ Public Class RRTests
     <Fact>
     Public Sub ToleranceAndCoefficientTakeNoTextThatIsNotANumber()
         Dim f = Start()
-        CType(Find(f, "NUD1"), NumericUpDown).Value = 6
+        SetBandCount(f, 6)
         Type(f, "B_E", "TB_E", "abc")
         Type(f, "B_T", "TB_T", "abc")
         Assert.Equal({"10", "15"}, {Find(f, "TB_E").Text, Find(f, "TB_T").Text})
@@ -96,10 +95,10 @@ Public Class RRTests
     Public Sub BandsWithoutToleranceOrCoefficientOnlySaySo()
         Dim f = Start()
         Assert.True(ClickToDialog(f, "B_T", Sub(d) d.Close()))
-        CType(Find(f, "NUD1"), NumericUpDown).Value = 3
+        SetBandCount(f, 3)
         Assert.True(ClickToDialog(f, "B_E", Sub(d) d.Close()))
         Assert.True(CType(Find(f, "TB_E"), TextBox).ReadOnly)
-        Assert.Equal({"10", "N/A", "N/A"}, {Find(f, "TB_R").Text, Find(f, "TB_E").Text, Find(f, "TB_T").Text})
+        Assert.Equal({"10", "N/A", "N/A"}, Values(f))
         f.Close()
     End Sub
 

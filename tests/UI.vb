@@ -47,6 +47,16 @@ Module UI
         Return dialog IsNot Nothing
     End Function
 
+    ''' <summary>Chooses the number of bands in NUD1.</summary>
+    Sub SetBandCount(ByVal f As Form, ByVal count As Integer)
+        CType(Find(f, "NUD1"), NumericUpDown).Value = count
+    End Sub
+
+    ''' <summary>The shown resistance, tolerance and temperature coefficient.</summary>
+    Function Values(ByVal f As Form) As String()
+        Return {Find(f, "TB_R").Text, Find(f, "TB_E").Text, Find(f, "TB_T").Text}
+    End Function
+
     Function Bands(ByVal f As Form, ByVal count As Integer) As Color()
         Return Enumerable.Range(0, count).Select(Function(i) Find(f, "B" & i).BackColor).ToArray()
     End Function
