@@ -367,7 +367,7 @@ Partial Class RR
         '
         'RR
         '
-        Me.AccessibleRole = System.Windows.Forms.AccessibleRole.ScrollBar
+        Me.AccessibleRole = System.Windows.Forms.AccessibleRole.Default
         Me.AutoScaleBaseSize = New System.Drawing.Size(7, 18)
         Me.BackColor = System.Drawing.Color.LightSkyBlue
         Me.BackgroundImage = CType(resources.GetObject("$this.BackgroundImage"), System.Drawing.Image)
