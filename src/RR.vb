@@ -248,7 +248,7 @@ Public Class RR
 
             ' Make sure that Value will be in the range of sum of sig and mul
 
-            Dim RR As Integer
+            Dim DIGITS As Integer
             Dim FMT As Integer
             Dim ZFLAG As Boolean
             If IsNumeric(TB_R.Text) Then
@@ -302,23 +302,23 @@ Public Class RR
             End Select
             '
             If FMT < 10 Then
-                RR = Int(TB_RO / (10 ^ FMT))
+                DIGITS = Int(TB_RO / (10 ^ FMT))
             Else
                 ' For gold and silver, 9 - FMT gives -1 and -2, so the value is scaled up instead:
                 ' 4.7 with FMT 10 gives 47. CDec drops the binary rounding of dividing by 0.1 or 0.01,
                 ' so 1.2 gives 12 and not 11.
-                RR = Int(CDec(TB_RO / (10 ^ (9 - FMT))))
+                DIGITS = Int(CDec(TB_RO / (10 ^ (9 - FMT))))
             End If
             '
-            BANDR(0) = Val(Mid(CStr(RR), 1, 1))
+            BANDR(0) = Val(Mid(CStr(DIGITS), 1, 1))
             B0.BackColor = CCOLOR(BANDR(0))
-            BANDR(1) = Val(Mid(CStr(RR), 2, 1))
+            BANDR(1) = Val(Mid(CStr(DIGITS), 2, 1))
             B1.BackColor = CCOLOR(BANDR(1))
             If ZFLAG Then
                 BANDR(2) = FMT
                 B2.BackColor = CCOLOR(FMT)
             Else
-                BANDR(2) = Val(Mid(CStr(RR), 3, 1))
+                BANDR(2) = Val(Mid(CStr(DIGITS), 3, 1))
                 B2.BackColor = CCOLOR(BANDR(2))
                 BANDR(3) = FMT
                 B3.BackColor = CCOLOR(BANDR(3))
