@@ -27,7 +27,7 @@ Public Class RR
     '
     Public Shared CCOLOR(13) As Color '0 is Black
     '
-    Public Shared BFMT As Object = New Integer(6, 12) {
+    Public Shared BFMT As Integer(,) = New Integer(6, 12) {
         {99, 99, 99, 99, 99, 99, 99, 99, 99, 99, 99, 99, 99},
         {99, 1, 2, 3, 4, 5, 6, 7, 8, 9, 99, 99, 99},
         {0, 1, 2, 3, 4, 5, 6, 7, 8, 9, 99, 99, 99},
