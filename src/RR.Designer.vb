@@ -283,7 +283,7 @@ Partial Class RR
         'LK_TITI
         '
         Me.LK_TITI.BackColor = System.Drawing.Color.Transparent
-        Me.LK_TITI.Font = New System.Drawing.Font("Rockwell", 6.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline), System.Drawing.FontStyle))
+        Me.LK_TITI.Font = New System.Drawing.Font("Rockwell", 6.0!, System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline)
         Me.LK_TITI.Location = New System.Drawing.Point(564, 150)
         Me.LK_TITI.Name = "LK_TITI"
         Me.LK_TITI.Size = New System.Drawing.Size(136, 81)

@@ -233,7 +233,7 @@ Public Class RR
         CBAND = N
         C_Click = False '<- just in case that was a click on another Color-band
         ' The dialog opens at this form's top-left corner.
-        RC1.Location = New Point(Me.Location.X, Me.Location.Y)
+        RC1.Location = Me.Location
         RC1.ShowDialog()
         If C_Click Then
             Show_Band()
