@@ -250,7 +250,7 @@ Public Class RR
 
             Dim DIGITS As Integer
             Dim FMT As Integer
-            Dim ZFLAG As Boolean
+            Dim TWO_DIGITS As Boolean
             If IsNumeric(TB_R.Text) Then
                 TB_RO = CDbl(TB_R.Text)
                 Select Case NUD1.Value
@@ -271,32 +271,32 @@ Public Class RR
             Select Case NUD1.Value
                 Case 3, 4 'set sequence
                     '
-                    ZFLAG = True
+                    TWO_DIGITS = True
                     '
                 Case 5, 6
-                    ZFLAG = False
+                    TWO_DIGITS = False
             End Select
 
-            ' FMT is the multiplier color, picked so the quotient keeps exactly two digits (ZFLAG)
+            ' FMT is the multiplier color, picked so the quotient keeps exactly two digits (TWO_DIGITS)
             ' or three digits. Colors 10 and 11 are gold and silver. Example, 4 bands and 4700:
             ' FMT 2 gives 47, so the bands are yellow, violet, red.
             Select Case TB_RO
                 Case Is < 1
-                    If ZFLAG Then FMT = 11 Else FMT = 0
+                    If TWO_DIGITS Then FMT = 11 Else FMT = 0
                 Case Is < 10
-                    If ZFLAG Then FMT = 10 Else FMT = 11
+                    If TWO_DIGITS Then FMT = 10 Else FMT = 11
                 Case Is < 100
-                    If ZFLAG Then FMT = 0 Else FMT = 10
+                    If TWO_DIGITS Then FMT = 0 Else FMT = 10
                 Case Is < 1000
-                    If ZFLAG Then FMT = 1 Else FMT = 0
+                    If TWO_DIGITS Then FMT = 1 Else FMT = 0
                 Case Is < 10000
-                    If ZFLAG Then FMT = 2 Else FMT = 1
+                    If TWO_DIGITS Then FMT = 2 Else FMT = 1
                 Case Is < 100000
-                    If ZFLAG Then FMT = 3 Else FMT = 2
+                    If TWO_DIGITS Then FMT = 3 Else FMT = 2
                 Case Is < 1000000
-                    If ZFLAG Then FMT = 4 Else FMT = 3
+                    If TWO_DIGITS Then FMT = 4 Else FMT = 3
                 Case Is < 10000000
-                    If ZFLAG Then FMT = 5 Else FMT = 4
+                    If TWO_DIGITS Then FMT = 5 Else FMT = 4
                 Case Is < 100000000
                     FMT = 6
             End Select
@@ -314,7 +314,7 @@ Public Class RR
             B0.BackColor = CCOLOR(BANDR(0))
             BANDR(1) = Val(Mid(CStr(DIGITS), 2, 1))
             B1.BackColor = CCOLOR(BANDR(1))
-            If ZFLAG Then
+            If TWO_DIGITS Then
                 BANDR(2) = FMT
                 B2.BackColor = CCOLOR(FMT)
             Else
